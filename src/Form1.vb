@@ -71,6 +71,35 @@ Public Class Form1
         AddHandler Timer_Verif_date.Tick, AddressOf Timer_Verif_date_Tick
     End Sub
 
+    ''' <summary>
+    ''' Runs every second: refreshes maintenant and the clock, then shows the first active alert whose
+    ''' time has come and marks it as finished. desactiver_alerte rebuilds the list, so the loop stops there.
+    ''' </summary>
+    Private Sub Timer_Verif_date_Tick(sender As Object, e As EventArgs)
+        maintenant = Now
+        date_actuelle_Jour = maintenant.Day
+        date_actuelle_Mois = maintenant.Month
+        date_actuelle_Annee = maintenant.Year
+        date_actuelle_Heure = maintenant.Hour
+        date_actuelle_Minute = maintenant.Minute
+        date_actuelle_Seconde = maintenant.Second
+        TSSLB_Horloge.Text = maintenant.ToString()
+        For Each alerte As ListViewItem In LV_Liste_Alertes.Items
+            Dim date_alerte As Date = Date.Parse(alerte.SubItems(1).Text)
+            Dim heure_alerte As Date = Date.Parse(alerte.SubItems(2).Text)
+            If System.DateTime.Compare(maintenant, date_alerte.Date + heure_alerte.TimeOfDay) >= 0 Then
+                Dim notifier As New notif
+                notifier.Timer_Cache.Interval = TBAR_Alertes.Value * 1000
+                notifier.LB_Date.Text = alerte.SubItems(1).Text
+                notifier.LB_Heure.Text = alerte.SubItems(2).Text
+                notifier.LB_Message.Text = alerte.SubItems(3).Text
+                notifier.Show()
+                desactiver_alerte(0, alerte.Tag, date_alerte, heure_alerte, alerte.SubItems(3).Text)
+                Exit For
+            End If
+        Next
+    End Sub
+
     Private Sub BT_Cacher_Click(sender As Object, e As EventArgs) Handles BT_Cacher.Click
         Me.Hide()
     End Sub
@@ -83,6 +112,19 @@ Public Class Form1
         Else
             CBX_Auto_Start.Checked = False
         End If
+        ' The empty database shipped in the resources is copied to the user's data folder on first start.
+        Dim dossier_bdd As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), My.Application.Info.AssemblyName)
+        Dim fichier_bdd As String = IO.Path.Combine(dossier_bdd, "alertes.mdb")
+        If Not IO.File.Exists(fichier_bdd) Then
+            IO.Directory.CreateDirectory(dossier_bdd)
+            IO.File.WriteAllBytes(fichier_bdd, My.Resources.alertes)
+        End If
+        connection_String_bdd = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & fichier_bdd
+        con = New OleDbConnection
+        ds = New DataSet
+        maintenant = Now
+        liste_profils()
+        MAJ_liste_alertes()
         ' BT_Save_Reglages writes to the database only after this flag is set. Sound checkbox
         ' changes made before this point do not trigger a save.
         config_charger = True
@@ -111,7 +153,7 @@ Public Class Form1
         ' notification reads it.
         temps_defini = DTP_CAR.Value.Hour & " h " & DTP_CAR.Value.Minute & " min " & DTP_CAR.Value.Second & " sec"
         temps_restant = temps_Heures + temps_Minutes + temps_Secondes
-        LB_Restant.Text = "Temps restant " & temps_Heures & " h  " & temps_Minutes & " min  " & temps_Secondes & " secondes"
+        LB_Restant.Text = "Temps restant " & DTP_CAR.Value.Hour & " h  " & DTP_CAR.Value.Minute & " min  " & temps_Secondes & " secondes"
         LB_Restant.Visible = True
         Timer_compte_a_rebours.Enabled = True
     End Sub
@@ -336,9 +378,10 @@ Public Class Form1
                     Else
                         nbr_alertes = 0
                         ' Status 2 marks the alert as missed. desactiver_alerte then calls
-                        ' MAJ_liste_alertes again, which resets compteur, nbr_lignes, ds and both
-                        ' lists; this loop carries on from that shared state.
+                        ' MAJ_liste_alertes again, which rebuilds both lists and the counts from
+                        ' all rows, so this pass stops here.
                         desactiver_alerte(2, id, var_vide2, var_vide1, msg_alerte)
+                        Return Nothing
                     End If
                 Else
                     'Gestion liste d'alertes expirer
@@ -365,8 +408,6 @@ Public Class Form1
             Loop
             nbr_alertes = compteur_actif
             Me.TP_Liste_Actif.Text = "Alertes actives (" & compteur_actif & ")"
-            ' The expired count also includes rows that were just switched to status 2 in this
-            ' pass.
             Me.TP_Liste_Expire.Text = "Alertes expirées (" & nbr_lignes - compteur_actif & ")"
         Catch ex As Exception
             MsgBox("Erreur lors de la mise à jour de la liste des alertes", MsgBoxStyle.Critical, "Erreur")
@@ -750,7 +791,7 @@ Public Class Form1
         chrono_temps_Minutes = TimeSpan.FromMinutes(DTP_Chrono.Value.Minute).TotalSeconds
         chrono_temps_Secondes = DTP_Chrono.Value.Second
         temps_chrono = chrono_temps_Heures + chrono_temps_Minutes + chrono_temps_Secondes
-        LB_Chrono.Text = "Temps : " & chrono_temps_Heures & " h  " & chrono_temps_Minutes & " min  " & chrono_temps_Secondes & " secondes"
+        LB_Chrono.Text = "Temps : " & DTP_Chrono.Value.Hour & " h  " & DTP_Chrono.Value.Minute & " min  " & chrono_temps_Secondes & " secondes"
         LB_Chrono.Visible = True
         Timer_chrono.Enabled = True
     End Sub
