@@ -72,8 +72,9 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Runs every second: refreshes maintenant and the clock, then shows the first active alert whose
-    ''' time has come and marks it as finished. desactiver_alerte rebuilds the list, so the loop stops there.
+    ''' Runs every second: refreshes maintenant and the clock, then shows the first active alert
+    ''' whose time has come and marks it as finished. desactiver_alerte rebuilds the list, so the
+    ''' loop stops there.
     ''' </summary>
     Private Sub Timer_Verif_date_Tick(sender As Object, e As EventArgs)
         maintenant = Now

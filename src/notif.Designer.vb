@@ -146,6 +146,7 @@ Partial Class notif
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Name = "notif"
+        Me.ShowInTaskbar = False
         Me.Text = "LorsaVex Alert - Notification"
         CType(Me.PB_Exit, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)

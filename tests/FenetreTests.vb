@@ -105,6 +105,7 @@ Public Class FenetreTests
                      f.BT_Compte_A_Rebours.PerformClick()
                      Assert.True(Attendre(Function() Popups().Any(), 4))
                      Dim p = Popups().Single()
+                     Assert.True(p.IsHandleCreated)
                      Dim haut = Screen.GetWorkingArea(p).Height - p.Height
                      Assert.True(Attendre(Function() p.Timer_Cache.Enabled, 15))
                      Assert.InRange(p.Top, haut, haut + 2)
