@@ -90,7 +90,7 @@ Public Class Form1
             Dim heure_alerte As Date = Date.Parse(alerte.SubItems(2).Text)
             If System.DateTime.Compare(maintenant, date_alerte.Date + heure_alerte.TimeOfDay) >= 0 Then
                 Dim notifier As New notif
-                notifier.Timer_Cache.Interval = TBAR_Alertes.Value * 1000
+                notifier.Timer_Cache.Interval = Math.Max(TBAR_Alertes.Value * 1000, 1)
                 notifier.LB_Date.Text = alerte.SubItems(1).Text
                 notifier.LB_Heure.Text = alerte.SubItems(2).Text
                 notifier.LB_Message.Text = alerte.SubItems(3).Text
@@ -195,8 +195,8 @@ Public Class Form1
 
             Dim notifier As New notif
             ' TBAR_CAR is in seconds (0–60 in the designer) and Interval is in milliseconds, so
-            ' the default 10 gives 10000.
-            notifier.Timer_Cache.Interval = TBAR_CAR.Value * 1000
+            ' the default 10 gives 10000. Interval must be above 0, so 0 s gives 1 ms.
+            notifier.Timer_Cache.Interval = Math.Max(TBAR_CAR.Value * 1000, 1)
             notifier.LB_Titre.Text = "Compte à rebours - Notification"
             notifier.LB_Date.Visible = False
             notifier.LB_Date_Titre.Visible = False
@@ -221,6 +221,8 @@ Public Class Form1
         restant_m = 0
         restant_s = 0
         LB_Restant.Text = Nothing
+        ' The start button comes back as it does when the picker changes.
+        DTP_CAR_ValueChanged(Nothing, Nothing)
     End Sub
 
     Private Sub DTP_CAR_ValueChanged(sender As Object, e As EventArgs) Handles DTP_CAR.ValueChanged
@@ -411,6 +413,7 @@ Public Class Form1
             Me.TP_Liste_Actif.Text = "Alertes actives (" & compteur_actif & ")"
             Me.TP_Liste_Expire.Text = "Alertes expirées (" & nbr_lignes - compteur_actif & ")"
         Catch ex As Exception
+            con.Close()
             MsgBox("Erreur lors de la mise à jour de la liste des alertes", MsgBoxStyle.Critical, "Erreur")
         End Try
         LB_User.Text = My.User.Name.Split("\")(1)
@@ -460,6 +463,7 @@ Public Class Form1
             'Si la MAJ se fait en automatique dans le code ci-dessous, inutile de la faire depuis un bouton!
 
         Catch ex As Exception
+            con.Close()
             MsgBox("Erreur lors de l'ajout de l'alerte", MsgBoxStyle.Critical)
         End Try
         RAZ_Form_Ajout_Modif()
@@ -517,6 +521,7 @@ Public Class Form1
                 Exit Sub
             End If
         Catch ex As Exception
+            con.Close()
             MsgBox("Erreur lors de la récuparation des donnée de l'alerte a modifier.", MsgBoxStyle.Critical)
         End Try
     End Sub
@@ -567,6 +572,7 @@ Public Class Form1
             cmd.Connection.Close()
             MsgBox("L'alerte a bien été modifiée.", MsgBoxStyle.Information, "Alerte modifiée")
         Catch ex As Exception
+            con.Close()
             MsgBox("Erreur lors de la modification de l'alerte", MsgBoxStyle.Critical)
         End Try
         ds.Clear()
@@ -611,6 +617,7 @@ Public Class Form1
             cmd.Connection.Close()
             MsgBox("L'alerte a bien été supprimée.", MsgBoxStyle.Information, "Suppresion effectuée")
         Catch ex As Exception
+            con.Close()
             MsgBox("Erreur lors de la suppression de l'alerte", MsgBoxStyle.Critical)
         End Try
         ds.Clear()
@@ -654,6 +661,10 @@ Public Class Form1
 
             End If
         Catch ex As Exception
+            con.Close()
+            ' A missed alert keeps status 1, so a reload would find it again and call this function
+            ' back without end.
+            If status = 2 Then Return Nothing
         End Try
         MAJ_liste_alertes()
         Return Nothing
@@ -762,6 +773,7 @@ Public Class Form1
                 cmd.Connection.Close()
                 MsgBox("Les paramètres ont été sauvegardés dans votre profil nommé """ & LB_User.Text & """.", MsgBoxStyle.Information, "Paramètres sauvegardés")
             Catch ex As Exception
+                con.Close()
                 MsgBox("Erreur lors de la sauvagerde des paramètres dans votre profil nommé """ & LB_User.Text & """", MsgBoxStyle.Critical, "Impossible de sauvegarder les paramètres")
             End Try
         End If
@@ -856,7 +868,10 @@ Public Class Form1
             MsgBox("Vu qu'il s'agit de votre première utilisation d'LorsaVex Alert, un nouveau profil nommé """ & pseudo_nouveau_profil & """" & " a été créé pour vous." & vbCr _
                    & vbCr & "Un profil contient tous les paramètres ainsi que les alertes que vous créerez. Chacun a donc ses propres données.", MsgBoxStyle.Information, "Nouveau profil créé")
         Catch ex As Exception
+            con.Close()
             MsgBox("Erreur lors de l'ajout du nouveau profil", MsgBoxStyle.Critical, "Nouveau profil non créé")
+            ' liste_profils would find no profile again and call this function back without end.
+            Return Nothing
         End Try
         liste_profils()
         Return Nothing
@@ -936,6 +951,7 @@ Public Class Form1
 
             Return Nothing
         Catch ex As Exception
+            con.Close()
             MsgBox("Impossible de lister les profils.", MsgBoxStyle.Critical, "Impossible de lister les profils")
             Return Nothing
         End Try

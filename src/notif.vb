@@ -48,9 +48,9 @@ Public Class notif
             Timer_Cache.Enabled = True
         Else
             'Sinon on continue d'avancer
-            Me.Location = New Point(Position_gauche, Position_en_cours)
             'Déplacement vertical (pour faire apparaittre vers le haut
             Position_en_cours = Position_en_cours - 2
+            Me.Location = New Point(Position_gauche, Position_en_cours)
         End If
     End Sub
     'Croix de fermeture

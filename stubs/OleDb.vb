@@ -9,13 +9,15 @@ Namespace Global.System.Data.OleDb
         Public Property ConnectionString As String
         Friend sqlite As SqliteConnection
 
+        ''' <summary>As OleDb does, Open throws while the connection is open, and Close on a closed one does nothing.</summary>
         Public Sub Open()
+            If sqlite IsNot Nothing AndAlso sqlite.State = ConnectionState.Open Then Throw New InvalidOperationException("The connection is already open.")
             sqlite = New SqliteConnection("Data Source=" & Regex.Match(ConnectionString, "Data Source=([^;]*)").Groups(1).Value)
             sqlite.Open()
         End Sub
 
         Public Sub Close()
-            sqlite.Close()
+            If sqlite IsNot Nothing Then sqlite.Close()
         End Sub
 
         ''' <summary>

@@ -2,7 +2,7 @@ Imports System.Threading
 
 Public Class AlertesTests
     <Fact>
-    Public Sub Premier_demarrage_cree_le_profil_de_l_utilisateur_puis_le_reprend()
+    Public Sub Premier_demarrage_cree_le_profil_de_l_utilisateur_puis_le_reprend_ou_signale_l_echec_une_fois()
         SurLeFil(Sub()
                      Dim dossier = NouveauDossier()
                      Dim f = Ouvrir(dossier)
@@ -13,6 +13,9 @@ Public Class AlertesTests
                      f = Ouvrir(dossier)
                      Assert.Empty(Boites)
                      Assert.Equal("Profils (1)", f.TP_Profils.Text)
+                     Base(dossier, "DELETE FROM profils; CREATE TRIGGER refus BEFORE INSERT ON profils BEGIN SELECT RAISE(ABORT, 'lecture seule'); END")
+                     f = Ouvrir(dossier)
+                     Assert.Equal("Nouveau profil non créé", Boites.Single())
                  End Sub)
     End Sub
 
@@ -50,7 +53,7 @@ Public Class AlertesTests
     End Sub
 
     <Fact>
-    Public Sub Ajouter_refuse_une_heure_passee_et_un_message_vide_sans_rien_ecrire()
+    Public Sub Ajouter_refuse_une_heure_passee_un_message_vide_ou_une_base_qui_refuse_sans_rien_ecrire()
         SurLeFil(Sub()
                      Dim dossier = NouveauDossier()
                      Dim f = Ouvrir(dossier)
@@ -59,6 +62,9 @@ Public Class AlertesTests
                      Assert.Equal("Trop tard", f.TB_Message.Text)
                      Ajouter(f, Now.AddHours(1), "")
                      Assert.Contains("Message vide", Boites)
+                     Base(dossier, "CREATE TRIGGER refus BEFORE INSERT ON alertes BEGIN SELECT RAISE(ABORT, 'lecture seule'); END")
+                     Ajouter(f, Now.AddHours(1), "Refusée")
+                     Assert.DoesNotContain("Erreur", Boites)
                      f = Ouvrir(dossier)
                      Assert.Equal("Alertes actives (0)", f.TP_Liste_Actif.Text)
                      Assert.Equal("Alertes expirées (0)", f.TP_Liste_Expire.Text)
@@ -128,6 +134,9 @@ Public Class AlertesTests
                      Assert.Equal("Alerte - Notification", p.LB_Titre.Text)
                      Assert.Equal("Appeler", p.LB_Message.Text)
                      Assert.Equal(20000, p.Timer_Cache.Interval)
+                     f.TBAR_Alertes.Value = 0
+                     Ajouter(f, Now.AddSeconds(2), "Rappeler")
+                     Assert.True(Attendre(Function() f.LV_Liste_Alertes_Expirer.Items.Count = 2))
                  End Sub)
     End Sub
 
@@ -140,6 +149,10 @@ Public Class AlertesTests
                      Ajouter(f, Now.AddDays(1), "Demain")
                      f.Dispose()
                      Thread.Sleep(2500)
+                     Base(dossier, "CREATE TRIGGER refus BEFORE UPDATE ON alertes BEGIN SELECT RAISE(ABORT, 'lecture seule'); END")
+                     f = Ouvrir(dossier)
+                     Assert.Empty(Popups())
+                     Base(dossier, "DROP TRIGGER refus")
                      f = Ouvrir(dossier)
                      Assert.Equal("Alertes actives (1)", f.TP_Liste_Actif.Text)
                      Assert.Equal("Alertes expirées (1)", f.TP_Liste_Expire.Text)

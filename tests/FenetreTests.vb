@@ -17,6 +17,7 @@ Public Class FenetreTests
                      Assert.False(f.BT_Compte_A_Rebours.Enabled)
                      f.DTP_CAR.Value = New Date(2012, 7, 10, 0, 0, 1)
                      Assert.True(f.BT_Compte_A_Rebours.Enabled)
+                     f.TBAR_CAR.Value = 0
                      Declencher(f.DTP_CAR, "OnKeyUp", New KeyEventArgs(Keys.Enter))
                      Assert.True(f.Timer_compte_a_rebours.Enabled)
                      Assert.True(Attendre(Function() Popups().Any(), 4))

@@ -96,6 +96,17 @@ Public Module Outils
         f.BT_Add_Alert.PerformClick()
     End Sub
 
+    ''' <summary>Runs sql on the program's database in dossier, as another program sharing the file would.</summary>
+    Public Sub Base(dossier As String, sql As String)
+        Using connexion As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & IO.Path.Combine(dossier, "SelneLio", "alertes.mdb"))
+            connexion.Open()
+            Using commande = connexion.CreateCommand()
+                commande.CommandText = sql
+                commande.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
     Public Function Popups() As List(Of Global.SelneLio.notif)
         Return Application.OpenForms.OfType(Of Global.SelneLio.notif)().ToList()
     End Function
