@@ -159,7 +159,7 @@ Public Class Form1
         Timer_compte_a_rebours.Enabled = True
     End Sub
 
-    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer_compte_a_rebours.Tick
+    Private Sub Timer_compte_a_rebours_Tick(sender As Object, e As EventArgs) Handles Timer_compte_a_rebours.Tick
         If temps_restant >= 1 Then
             restant_h = 0
             restant_m = 0
