@@ -353,9 +353,9 @@ Public Class Form1
                     ' Date and time are stored in separate columns. The day comes from
                     ' alertes_date and the clock time from alertes_heure, so a time of 14:30:05
                     ' gives that day at 14:30:05.
-                    Dim var_vide2 As Date = Date.Parse(date_alerte)
-                    Dim var_vide1 As Date = Date.Parse(heure_alerte)
-                    Dim date_combine As Date = New Date(var_vide2.Year, var_vide2.Month, var_vide2.Day, var_vide1.Hour, var_vide1.Minute, var_vide1.Second)
+                    Dim date_convertie As Date = Date.Parse(date_alerte)
+                    Dim heure_convertie As Date = Date.Parse(heure_alerte)
+                    Dim date_combine As Date = New Date(date_convertie.Year, date_convertie.Month, date_convertie.Day, heure_convertie.Hour, heure_convertie.Minute, heure_convertie.Second)
                     'Comparaison entre la date actuelle et la date de l'alerte.
                     Dim compare As Integer
                     Dim resultat As String
@@ -383,7 +383,7 @@ Public Class Form1
                         ' Status 2 marks the alert as missed. desactiver_alerte then calls
                         ' MAJ_liste_alertes again, which rebuilds both lists and the counts from
                         ' all rows, so this pass stops here.
-                        desactiver_alerte(2, id, var_vide2, var_vide1, msg_alerte)
+                        desactiver_alerte(2, id, date_convertie, heure_convertie, msg_alerte)
                         Return Nothing
                     End If
                 Else
@@ -510,12 +510,12 @@ Public Class Form1
                 alerte_msg = Trim(ds.Tables("Alerte a modifier").Rows(0)("alertes_msg"))
                 alerte_profil = Trim(ds.Tables("Alerte a modifier").Rows(0)("alertes_profil"))
 
-                Dim var_vide2 As Date = Date.Parse(alerte_date)
+                Dim date_convertie As Date = Date.Parse(alerte_date)
                 ' Setting the pickers raises their ValueChanged handlers, which load date_select_*
                 ' for BT_Modif_alertes_Click.
-                DTP_date.Value = New Date(var_vide2.Year, var_vide2.Month, var_vide2.Day)
-                Dim var_vide1 As Date = Date.Parse(alerte_heure)
-                DTP_heure.Value = New Date(var_vide2.Year, var_vide2.Month, var_vide2.Day, var_vide1.Hour, var_vide1.Minute, var_vide1.Second)
+                DTP_date.Value = New Date(date_convertie.Year, date_convertie.Month, date_convertie.Day)
+                Dim heure_convertie As Date = Date.Parse(alerte_heure)
+                DTP_heure.Value = New Date(date_convertie.Year, date_convertie.Month, date_convertie.Day, heure_convertie.Hour, heure_convertie.Minute, heure_convertie.Second)
                 TB_Message.Text = alerte_msg
             Else
                 Exit Sub
