@@ -358,17 +358,9 @@ Public Class Form1
                     Dim date_combine As Date = New Date(date_convertie.Year, date_convertie.Month, date_convertie.Day, heure_convertie.Hour, heure_convertie.Minute, heure_convertie.Second)
                     'Comparaison entre la date actuelle et la date de l'alerte.
                     Dim compare As Integer
-                    Dim resultat As String
                     compare = System.DateTime.Compare(maintenant, date_combine)
                     ' Below zero means maintenant is still before the alert. An equal time counts
                     ' as missed.
-                    If compare < 0 Then
-                        resultat = "is earlier than"
-                    ElseIf compare = 0 Then
-                        resultat = "is the same time as"
-                    Else
-                        resultat = "is later than"
-                    End If
                     If compare < 0 Then
                         ligne(0) = id
                         ligne(1) = date_alerte
