@@ -592,14 +592,6 @@ Public Class Form1
 
             Dim maReq As String
             maReq = ""
-            Dim date_alerte As Date
-            Dim heure_alerte As String
-            Dim message_alerte As String
-            Dim statut_actualiser As Integer
-            date_alerte = New Date(date_select_annee, date_select_mois, date_select_jour)
-            heure_alerte = date_select_Heure & ":" & date_select_minute & ":" & date_select_seconde
-            message_alerte = TB_Message.Text
-            statut_actualiser = 1
             ' The delete is restricted to both the id and the current profile.
             maReq = "DELETE FROM alertes WHERE alertes_id=" & alerte_selectionnee & " AND alertes_profil=" & profil_id
             Dim cmd As New OleDbCommand(maReq, con)
